@@ -1,5 +1,5 @@
 ''' <summary>
-''' IssueTracker's browser and its fixed start page are set in Browser.Designer.vb.
+''' IssueTracker's browser and its fixed start page are set in IssueTracker.Designer.vb.
 ''' </summary>
 Public Class IssueTracker
 
